@@ -3,6 +3,8 @@ Friend Module Gui
     'Each test starts from the default settings, with Setup done unless it says otherwise.
     Friend Sub StartFrom(Optional setupDone As Boolean = True)
         My.MyProject.Forms.Setup = Nothing
+        'Mono's Reset keeps the saved values of settings not yet loaded, so load them first.
+        Dim loaded As Boolean = My.Settings.Setup
         My.Settings.Reset()
         My.Settings.Setup = setupDone
     End Sub
