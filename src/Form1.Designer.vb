@@ -23,7 +23,7 @@ Partial Class Form1
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
         Me.ToolBar = New System.Windows.Forms.ToolStrip()
         Me.BackButton = New System.Windows.Forms.ToolStripButton()
-        Me.FowardButton = New System.Windows.Forms.ToolStripButton()
+        Me.ForwardButton = New System.Windows.Forms.ToolStripButton()
         Me.StopButton = New System.Windows.Forms.ToolStripButton()
         Me.HomeButton = New System.Windows.Forms.ToolStripButton()
         Me.SearchButton = New System.Windows.Forms.ToolStripButton()
@@ -44,12 +44,12 @@ Partial Class Form1
         '
         'ToolBar
         '
-        Me.ToolBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackButton, Me.FowardButton, Me.StopButton, Me.HomeButton, Me.SearchButton, Me.SetupButton})
+        Me.ToolBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackButton, Me.ForwardButton, Me.StopButton, Me.HomeButton, Me.SearchButton, Me.SetupButton})
         Me.ToolBar.Name = "ToolBar"
         Me.BackButton.Name = "BackButton"
         Me.BackButton.Text = "Back"
-        Me.FowardButton.Name = "FowardButton"
-        Me.FowardButton.Text = "Foward"
+        Me.ForwardButton.Name = "ForwardButton"
+        Me.ForwardButton.Text = "Foward"
         Me.StopButton.Name = "StopButton"
         Me.StopButton.Text = "Stop"
         Me.HomeButton.Name = "HomeButton"
@@ -90,7 +90,7 @@ Partial Class Form1
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents ToolBar As System.Windows.Forms.ToolStrip
     Friend WithEvents BackButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents FowardButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ForwardButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents StopButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents HomeButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SearchButton As System.Windows.Forms.ToolStripButton

@@ -12,7 +12,7 @@ Public Class Form1
     'Reads the settings onto the window; Setup's OK calls it again.
     Friend Sub ApplySettings()
         BackButton.Visible = My.Settings.Back_Visible
-        FowardButton.Visible = My.Settings.Foward_Visible
+        ForwardButton.Visible = My.Settings.Foward_Visible
         StopButton.Visible = My.Settings.Stop_Visible
         HomeButton.Visible = My.Settings.Home_Visible
         SearchButton.Visible = My.Settings.Search_Visible
@@ -38,7 +38,7 @@ Public Class Form1
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub FowardButton_Click(sender As Object, e As EventArgs) Handles FowardButton.Click
+    Private Sub ForwardButton_Click(sender As Object, e As EventArgs) Handles ForwardButton.Click
         WebBrowser1.GoForward()
     End Sub
 
